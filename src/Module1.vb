@@ -31,6 +31,7 @@ Module Module1
     Public Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Integer)
 
     Public Const MAX_PATH As Short = 260
+    Public Const SW_SHOWNORMAL As Short = 1
 	
 	Public strWinPath As String
 	Public strDisk As String
@@ -147,4 +148,15 @@ Module Module1
 				getVersion = "Failed"
 		End Select
 	End Function
+	''' <summary>
+	''' The start: the Windows directory, its drive and the driver's folder there, then the wizard as
+	''' the main window; the argument manual opens the wired-model screen beside it.
+	''' </summary>
+	Public Sub Main(ByVal CmdArgs() As String)
+		strWinPath = GetWinPath()
+		strDisk = Left(strWinPath, 3)
+		strInstallPath = strDisk & PROGRAM_DIRECTORT_ENGLISH & "\" & Generic_DIRECTORY & "\"
+		If UBound(CmdArgs) >= 0 AndAlso CmdArgs(0) = "manual" Then manual.Show()
+		System.Windows.Forms.Application.Run(wizard)
+	End Sub
 End Module
