@@ -115,15 +115,15 @@ Public Class WizardTests
 	<Fact>
 	Public Sub UtilityWithAnOlderDriverUninstallsItThenStartsSetup()
 		Dim c As New Cd("2.5.1.2600")
-		c.Add(InstallPath & "Driver.DLL")
+		Dim Driver As String = c.Add(InstallPath & "Driver.DLL")
 		c.Add(InstallPath & "Version", "55")
-		c.Add(InstallPath & "Uninst.isu", InstallPath & "Driver.DLL" & vbCrLf)
+		Dim Log As String = c.Add(InstallPath & "Uninst.isu", InstallPath & "Driver.DLL" & vbCrLf)
 		c.Program("Setup\Setup.exe")
 		Directory.CreateDirectory(Path.Combine(c.Root, "C:/Windows"))
 		File.Copy(Path.Combine(Cd.Stubs, "IsUninst.exe"), Path.Combine(c.Root, "C:/Windows/IsUninst.exe"))
 		c.Start(Sub(w) Cd.Raise(w.Command4, "OnClick"))
-		Assert.False(File.Exists(Path.Combine(c.Root, "C:/Program Files/Network Print Monitor/Driver.DLL")))
-		Assert.False(File.Exists(Path.Combine(c.Root, "C:/Program Files/Network Print Monitor/Uninst.isu")))
+		Assert.False(File.Exists(Driver))
+		Assert.False(File.Exists(Log))
 		Assert.Equal({"Setup/Setup.exe"}, c.Ran(1))
 	End Sub
 
