@@ -93,16 +93,19 @@ Module Module1
 	
 	''' <summary>
 	''' File number 1 is fixed, so it must not already be open when this runs; a missing file raises
-	''' an error to the caller.
+	''' an error to the caller, as does an empty or non-numeric one, which is closed first.
 	''' </summary>
 	Public Function GetFileVersion(ByRef filename As String) As Short
 		Dim Rstr As Short
 		Dim a(0) As Integer
 		
         FileOpen(1, filename, OpenMode.Input)
-        Input(1, Rstr)  'filename need to close
-		a(0) = 1
-		FileClose(a)
+		Try
+			Input(1, Rstr) 'filename need to close
+		Finally
+			a(0) = 1
+			FileClose(a)
+		End Try
 		GetFileVersion = Rstr
 	End Function
 	
@@ -117,8 +120,7 @@ Module Module1
 		OSInfo.szCSDVersion = Space(128)
 		'Get the OS version
 		OsStatus = GetVersionExA(OSInfo)
-		' Any platform and version pair not listed, such as platform 1 with minor version 90,
-		' leaves the result as Nothing.
+		' Any platform and version pair not listed leaves the result as Nothing.
 		Select Case OSInfo.dwPlatformId
 			'Windows 95/98/ME
 			Case 1
@@ -126,6 +128,8 @@ Module Module1
 					getVersion = "Windows 95"
 				ElseIf OSInfo.dwMinorVersion = 10 Then 
                     getVersion = "Windows 98"
+				ElseIf OSInfo.dwMinorVersion = 90 Then
+					getVersion = "Windows ME"
 				End If
 				'Windows NT/2000
 			Case 2
