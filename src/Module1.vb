@@ -46,7 +46,7 @@ Module Module1
 	Public iLanguage As Short
 	Public iFileVersion As Short
 	
-	Public Const PROGRAM_DIRECTORT_ENGLISH As String = "Program Files"
+	Public Const PROGRAM_DIRECTORY_ENGLISH As String = "Program Files"
 	Public Const Generic_DIRECTORY As String = "Network Print Monitor"
 	Public Const Generic_DRIVER_FILENAME As String = "Driver.DLL"
 	Public Const Generic_WIZARD_FILENAME As String = "PSWizard.exe"
@@ -69,7 +69,7 @@ Module Module1
 	''' </summary>
 	Public Function FileExists(ByRef filename As String) As Short
 		On Error Resume Next
-		FileExists = CShort(Len(Dir(filename, FileAttribute.Normal)))
+		FileExists = Len(Dir(filename, FileAttribute.Normal))
 		If Err.Number Or (FileExists = 0) Then
 			FileExists = 0
 		Else
@@ -97,14 +97,12 @@ Module Module1
 	''' </summary>
 	Public Function GetFileVersion(ByRef filename As String) As Short
 		Dim Rstr As Short
-		Dim a(0) As Integer
 		
         FileOpen(1, filename, OpenMode.Input)
 		Try
 			Input(1, Rstr) 'filename need to close
 		Finally
-			a(0) = 1
-			FileClose(a)
+			FileClose(1)
 		End Try
 		GetFileVersion = Rstr
 	End Function
@@ -112,14 +110,13 @@ Module Module1
 	Public Function getVersion() As String
 		'Returns OS version in a string
 		Dim OSInfo As OSVERSIONINFO
-		Dim OsStatus As Short
 		
 		'Set the structure size
 		OSInfo.dwOSVersionInfoSize = 148
 		'Create a string as a buffer
 		OSInfo.szCSDVersion = Space(128)
 		'Get the OS version
-		OsStatus = GetVersionExA(OSInfo)
+		GetVersionExA(OSInfo)
 		' Any platform and version pair not listed leaves the result as Nothing.
 		Select Case OSInfo.dwPlatformId
 			'Windows 95/98/ME
@@ -159,7 +156,7 @@ Module Module1
 	Public Sub Main(ByVal CmdArgs() As String)
 		strWinPath = GetWinPath()
 		strDisk = Left(strWinPath, 3)
-		strInstallPath = strDisk & PROGRAM_DIRECTORT_ENGLISH & "\" & Generic_DIRECTORY & "\"
+		strInstallPath = strDisk & PROGRAM_DIRECTORY_ENGLISH & "\" & Generic_DIRECTORY & "\"
 		If UBound(CmdArgs) >= 0 AndAlso CmdArgs(0) = "manual" Then manual.Show()
 		System.Windows.Forms.Application.Run(wizard)
 	End Sub
