@@ -11,8 +11,6 @@ Friend Class wizard
 	Private Declare Function SetCursor Lib "user32"  (ByVal hCursor As Integer) As Integer
 	Private Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Integer)
 	Private Sub wizard_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-        Dim nResult As Object
-        nResult = 0
         iSetupwizardhelp = 0
 		Label3.Visible = True
 		Label4.Visible = True
@@ -32,18 +30,12 @@ Friend Class wizard
     ''' cursor, then removes an older driver if needed and starts setup.
     ''' </summary>
     Private Sub imgSetupWizard_MouseUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) 
-        ' Integer division maps .NET values to VB6 codes: MouseButtons.Left (&H100000) gives 1,
-        ' Right (&H200000) gives 2, and Keys.Shift (&H10000) gives 1.
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         ' Converted to twips so the hit test below can use twip bounds. At 96 DPI a pixel is 15
         ' twips, so 1965 x 465 twips is 131 x 31 pixels.
         Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
         Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         Dim hCursor As Integer
-        Dim tempLong As Integer
-        Dim tmpCmd As Object
-        Dim tempLong2 As Integer
+        Dim hOldCursor As Integer
         hCursor = LoadCursorFromFile("setup\images\hourglas.ani")
         ' A zero handle means the cursor file could not be loaded, and End then stops the whole
         ' application, not just this handler.
@@ -52,7 +44,7 @@ Friend Class wizard
         End If
         If X >= 0 And X <= 1965 And (Y >= 0 And Y <= 465) Then
 
-            tempLong = SetCursor(hCursor)
+            hOldCursor = SetCursor(hCursor)
 
             bFileExists = False
             bVersionFileExists = False
@@ -104,15 +96,15 @@ Friend Class wizard
             If getVersion() = "Windows Vista or higher" Or getVersion() = "Windows XP x64" Then
                 ShellExecute(Me.Handle.ToInt32, "open", "Setup2\Setup.exe", "", "", SW_SHOWNORMAL)
             Else
-                ' Any installed version other than &H38 goes through uninstall and reinstall. A
-                ' matching version only starts the installed PSWizard.exe.
-                If iFileVersion <> &H38 Then
+                ' Any installed version other than VERSION_NUMBER goes through uninstall and
+                ' reinstall. A matching version only starts the installed PSWizard.exe.
+                If iFileVersion <> VERSION_NUMBER Then
                     If bUninstallFileExists And bUninstallLogFileExists Then
                         ' This builds: <win>\IsUninst.exe -a -f"<install>Uninst.isu"
                         ' -c"<install>Loader.dll". The quotes keep paths with spaces intact.
                         strUnInstallCommand = strWinPath & "\IsUninst.exe -a -f" & """" & strInstallPath & "Uninst.isu" & """" & " -c" & """" & strInstallPath & "Loader.dll" & """"
 
-                        tmpCmd = Shell(strUnInstallCommand, AppWinStyle.NormalFocus)
+                        Shell(strUnInstallCommand, AppWinStyle.NormalFocus)
                         ' Polls with no time limit until the uninstaller has deleted Driver.DLL.
                         ' DoEvents keeps the form repainting meanwhile.
                         Do While FileExists(strAllName)
@@ -124,13 +116,13 @@ Friend Class wizard
                     Else
                         Sleep(1000)
                     End If
-                    tmpCmd = Shell("Setup\Setup.exe", AppWinStyle.NormalFocus)
+                    Shell("Setup\Setup.exe", AppWinStyle.NormalFocus)
                     ' SetCursor returned the previous cursor handle, so passing it back restores
                     ' that cursor.
-                    tempLong2 = SetCursor(tempLong)
+                    SetCursor(hOldCursor)
                 Else
-                    tmpCmd = Shell(strInstallPath & "PSWizard.exe", AppWinStyle.NormalFocus)
-                    tempLong2 = SetCursor(tempLong)
+                    Shell(strInstallPath & "PSWizard.exe", AppWinStyle.NormalFocus)
+                    SetCursor(hOldCursor)
                 End If
 
             End If
@@ -214,7 +206,6 @@ Friend Class wizard
     ''' setup steps as imgSetupWizard_MouseUp.
     ''' </summary>
     Private Sub Command4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command4.Click
-        Dim nResult As Object
         Dim X As Object
         Dim Y As Object
         If Command4.Text = "WPS-1133" Then
@@ -269,11 +260,11 @@ Friend Class wizard
             If getVersion() = "Windows Vista or higher" Or getVersion() = "Windows XP x64" Then
                 ShellExecute(Me.Handle.ToInt32, "open", "Setup2\Setup.exe", "", "", SW_SHOWNORMAL)
             Else
-                If iFileVersion <> &H38 Then
+                If iFileVersion <> VERSION_NUMBER Then
                     If bUninstallFileExists And bUninstallLogFileExists Then
                         strUnInstallCommand = strWinPath & "\IsUninst.exe -a -f" & """" & strInstallPath & "Uninst.isu" & """" & " -c" & """" & strInstallPath & "Loader.dll" & """"
 
-                        nResult = Shell(strUnInstallCommand, AppWinStyle.NormalFocus)
+                        Shell(strUnInstallCommand, AppWinStyle.NormalFocus)
                         Do While FileExists(strAllName)
                             System.Windows.Forms.Application.DoEvents()
                         Loop
@@ -281,9 +272,9 @@ Friend Class wizard
                     Else
                         Sleep(1000)
                     End If
-                    nResult = Shell("Setup\Setup.exe", AppWinStyle.NormalFocus)
+                    Shell("Setup\Setup.exe", AppWinStyle.NormalFocus)
                 Else
-                    nResult = Shell(strInstallPath & "PSWizard.exe", AppWinStyle.NormalFocus)
+                    Shell(strInstallPath & "PSWizard.exe", AppWinStyle.NormalFocus)
                 End If
             End If
         End If
